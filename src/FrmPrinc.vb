@@ -116,9 +116,9 @@ Friend Class FrmPrinc
     'Demande de Nouvelle partie par l'utilisateur
     Private Sub MnuFichierNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuFichierNew.Click
         While Me.PanResult.Controls.Count > 0
-            Dim Ctlr As Control = Me.PanResult.Controls(0)
-            Me.PanResult.Controls.Remove(Ctlr)
-            Ctlr.Dispose()
+            Dim Ctrl As Control = Me.PanResult.Controls(0)
+            Me.PanResult.Controls.Remove(Ctrl)
+            Ctrl.Dispose()
         End While
         Me.CmdValidCode.Enabled = True
     End Sub
@@ -162,9 +162,7 @@ Friend Class FrmPrinc
                 Next
             End If
         Next
-        Dim iRes(1) As Integer
-        iRes(0) = BP : iRes(1) = MP
-        Return iRes
+        Return New Integer() {BP, MP}
     End Function
 
 End Class
