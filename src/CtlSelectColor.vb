@@ -2,21 +2,21 @@ Imports System.ComponentModel
 
 Friend Class CtlSelectColor
 
-    Private lLst As New List(Of CtlColor)
+    Private mLstColor As New List(Of CtlColor)
 
 #Region "Properties"
 
     <DefaultValue("Mastermind.EColor.Aucune"), Description("Couleur sélectionnée")> _
     Public Property Selected As EColor
         Get
-            For Each itm As CtlColor In lLst
+            For Each itm As CtlColor In mLstColor
                 If itm.Selected Then Return itm.Color
             Next
             Return EColor.Aucune
         End Get
         Set(value As EColor)
             ' A value matching no swatch, such as Aucune, clears every selection.
-            For Each itm As CtlColor In lLst
+            For Each itm As CtlColor In mLstColor
                 If itm.Color = value Then
                     itm.Selected = True
                 Else
@@ -34,25 +34,25 @@ Friend Class CtlSelectColor
 
         ' The list stays empty until Load runs, so before then Selected reads Aucune and setting
         ' it does nothing.
-        lLst.Add(Color1)
-        lLst.Add(Color2)
-        lLst.Add(Color3)
-        lLst.Add(Color4)
-        lLst.Add(Color5)
-        lLst.Add(Color6)
-        lLst.Add(Color7)
-        lLst.Add(Color8)
+        mLstColor.Add(Color1)
+        mLstColor.Add(Color2)
+        mLstColor.Add(Color3)
+        mLstColor.Add(Color4)
+        mLstColor.Add(Color5)
+        mLstColor.Add(Color6)
+        mLstColor.Add(Color7)
+        mLstColor.Add(Color8)
 
-        For iIndex As Integer = 0 To lLst.Count - 1
+        For iIndex As Integer = 0 To mLstColor.Count - 1
             ' Swatches get EColor values 1 to 8 in order: Color1 takes 1, Color8 takes 8.
-            lLst(iIndex).Color = CType(iIndex + 1, EColor)
+            mLstColor(iIndex).Color = CType(iIndex + 1, EColor)
         Next
 
     End Sub
 
     Private Sub Color_Click(sender As Object, e As EventArgs) Handles Color1.Click, Color2.Click, Color3.Click, Color4.Click, Color5.Click, Color6.Click, Color7.Click, Color8.Click
         ' Clearing all first keeps at most one swatch selected.
-        For Each itm As CtlColor In lLst
+        For Each itm As CtlColor In mLstColor
             If itm.Selected Then itm.Selected = False
         Next
         CType(sender, CtlColor).Selected = True
